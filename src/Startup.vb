@@ -1,0 +1,36 @@
+Friend Module Startup
+    Public Started, ShowOptionsDialog, ShowConfigDialog, ShowLoginDialog, ShowMainDialog, ShowHelpDialog, LoopAgain As Boolean
+    ''' <summary>
+    ''' Created once and shown again on every pass.
+    ''' </summary>
+    Public LoginDialogInstance As New LoginDialog
+    Public OptionsDialogInstance As New MainForm
+    Public SplashScreen As New AboutBox
+    Public ErrorDialogInstance As New VersionForm
+    Public MainDialogInstance As New MenuForm
+    Public ConfigDialogInstance As New ConfigDialog
+    Public HelpDialogInstance As New HelpDialog
+    Function GetBaseDirectory() As String
+        Return AppDomain.CurrentDomain.BaseDirectory
+    End Function
+    <STAThread()> Sub Run()
+        ShowMainDialog = True
+        ShowConfigDialog = False
+        ShowOptionsDialog = False
+        ShowLoginDialog = False
+        LoopAgain = False
+        Started = True
+        ShowHelpDialog = False
+        ' Each window is modal, so they open one after another in this fixed order.
+        Do
+            ' Cleared every pass, so the loop ends unless a window below sets LoopAgain again
+            ' before closing.
+            LoopAgain = False
+            If ShowMainDialog = True Then MainDialogInstance.ShowDialog()
+            If ShowOptionsDialog = True Then OptionsDialogInstance.ShowDialog()
+            If ShowConfigDialog = True Then ConfigDialogInstance.ShowDialog()
+            If ShowLoginDialog = True Then LoginDialogInstance.ShowDialog()
+            If ShowHelpDialog = True Then HelpDialogInstance.ShowDialog()
+        Loop Until LoopAgain = False
+    End Sub
+End Module
