@@ -27,9 +27,9 @@ Partial Public Class MainForm
         Me.PowerTenButton = New System.Windows.Forms.Button
         Me.PowerButton = New System.Windows.Forms.Button
         Me.InverseButton = New System.Windows.Forms.Button
-        Me.TanhBtn = New System.Windows.Forms.Button
-        Me.CoshBtn = New System.Windows.Forms.Button
-        Me.SinhBtn = New System.Windows.Forms.Button
+        Me.ScientificButton3 = New System.Windows.Forms.Button
+        Me.ScientificButton2 = New System.Windows.Forms.Button
+        Me.ScientificButton1 = New System.Windows.Forms.Button
         Me.ReciprocalButton = New System.Windows.Forms.Button
         Me.BackspaceButton = New System.Windows.Forms.Button
         Me.PreviousAnswerButton = New System.Windows.Forms.Button
@@ -37,8 +37,8 @@ Partial Public Class MainForm
         Me.Memory1RecallButton = New System.Windows.Forms.Button
         Me.Memory2InButton = New System.Windows.Forms.Button
         Me.Memory1InButton = New System.Windows.Forms.Button
-        Me.TanBtn = New System.Windows.Forms.Button
-        Me.CosBtn = New System.Windows.Forms.Button
+        Me.TanButton = New System.Windows.Forms.Button
+        Me.CosButton = New System.Windows.Forms.Button
         Me.SinButton = New System.Windows.Forms.Button
         Me.CubeRootButton = New System.Windows.Forms.Button
         Me.CubedButton = New System.Windows.Forms.Button
@@ -46,16 +46,16 @@ Partial Public Class MainForm
         Me.AllClearButton = New System.Windows.Forms.Button
         Me.PlusMinusButton = New System.Windows.Forms.Button
         Me.ClearButton = New System.Windows.Forms.Button
-        Me.Digit9 = New System.Windows.Forms.Button
-        Me.Digit8 = New System.Windows.Forms.Button
-        Me.Digit7 = New System.Windows.Forms.Button
-        Me.Digit6 = New System.Windows.Forms.Button
-        Me.Digit5 = New System.Windows.Forms.Button
-        Me.Digit4 = New System.Windows.Forms.Button
-        Me.Digit3 = New System.Windows.Forms.Button
-        Me.Digit2 = New System.Windows.Forms.Button
-        Me.Digit1 = New System.Windows.Forms.Button
-        Me.Digit0 = New System.Windows.Forms.Button
+        Me.Digit9Button = New System.Windows.Forms.Button
+        Me.Digit8Button = New System.Windows.Forms.Button
+        Me.Digit7Button = New System.Windows.Forms.Button
+        Me.Digit6Button = New System.Windows.Forms.Button
+        Me.Digit5Button = New System.Windows.Forms.Button
+        Me.Digit4Button = New System.Windows.Forms.Button
+        Me.Digit3Button = New System.Windows.Forms.Button
+        Me.Digit2Button = New System.Windows.Forms.Button
+        Me.Digit1Button = New System.Windows.Forms.Button
+        Me.Digit0Button = New System.Windows.Forms.Button
         Me.PiButton = New System.Windows.Forms.Button
         Me.ExponentButton = New System.Windows.Forms.Button
         Me.SquaredButton = New System.Windows.Forms.Button
@@ -66,7 +66,7 @@ Partial Public Class MainForm
         Me.SubtractButton = New System.Windows.Forms.Button
         Me.Mem2Display = New System.Windows.Forms.Label
         Me.Mem1Display = New System.Windows.Forms.Label
-        Me.Display = New System.Windows.Forms.Label
+        Me.DisplayLabel = New System.Windows.Forms.Label
         Me.CalcMainMenu = New System.Windows.Forms.MainMenu
         Me.MenuFile = New System.Windows.Forms.MenuItem
         Me.MenuFileMenu = New System.Windows.Forms.MenuItem
@@ -76,9 +76,9 @@ Partial Public Class MainForm
         Me.MenuApplicationLinear = New System.Windows.Forms.MenuItem
         Me.MenuApplicationQuadratic = New System.Windows.Forms.MenuItem
         Me.MenuMode = New System.Windows.Forms.MenuItem
-        Me.MenuModeBasic = New System.Windows.Forms.MenuItem
-        Me.MenuModeAdvanced = New System.Windows.Forms.MenuItem
-        Me.MenuModeScientific = New System.Windows.Forms.MenuItem
+        Me.StandardModeMenuItem = New System.Windows.Forms.MenuItem
+        Me.FullModeMenuItem = New System.Windows.Forms.MenuItem
+        Me.ScientificModeMenuItem = New System.Windows.Forms.MenuItem
         Me.FunctionMiniModeMenuItem = New System.Windows.Forms.MenuItem
         Me.MenuOptions = New System.Windows.Forms.MenuItem
         Me.MenuOption1 = New System.Windows.Forms.MenuItem
@@ -93,11 +93,12 @@ Partial Public Class MainForm
         Me.HistoryBox = New System.Windows.Forms.RichTextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
-        Me.AddBtn = New System.Windows.Forms.Button
+        Me.AddButton = New System.Windows.Forms.Button
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.HelpProvider = New System.Windows.Forms.HelpProvider
         Me.Banner = New System.Windows.Forms.PictureBox
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.ScientificPanel = New System.Windows.Forms.Panel
         Me.SuspendLayout()
         'BohrButton
         Me.BohrButton.BackColor = System.Drawing.Color.LightSteelBlue
@@ -313,38 +314,38 @@ Partial Public Class MainForm
         Me.InverseButton.Size = New System.Drawing.Size(88, 32)
         Me.InverseButton.TabIndex = 28
         'TanhBtn
-        Me.TanhBtn.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.TanhBtn.Cursor = System.Windows.Forms.Cursors.Default
-        Me.TanhBtn.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TanhBtn.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.TanhBtn.Location = New System.Drawing.Point(408, 240)
-        Me.TanhBtn.Name = "TanhBtn"
-        Me.TanhBtn.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TanhBtn.Size = New System.Drawing.Size(40, 33)
-        Me.TanhBtn.TabIndex = 34
-        Me.TanhBtn.Text = "tanh"
+        Me.ScientificButton3.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ScientificButton3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ScientificButton3.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ScientificButton3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ScientificButton3.Location = New System.Drawing.Point(408, 240)
+        Me.ScientificButton3.Name = "TanhBtn"
+        Me.ScientificButton3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ScientificButton3.Size = New System.Drawing.Size(40, 33)
+        Me.ScientificButton3.TabIndex = 34
+        Me.ScientificButton3.Text = "tanh"
         'CoshBtn
-        Me.CoshBtn.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.CoshBtn.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoshBtn.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoshBtn.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoshBtn.Location = New System.Drawing.Point(408, 200)
-        Me.CoshBtn.Name = "CoshBtn"
-        Me.CoshBtn.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoshBtn.Size = New System.Drawing.Size(40, 33)
-        Me.CoshBtn.TabIndex = 32
-        Me.CoshBtn.Text = "cosh"
+        Me.ScientificButton2.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ScientificButton2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ScientificButton2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ScientificButton2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ScientificButton2.Location = New System.Drawing.Point(408, 200)
+        Me.ScientificButton2.Name = "CoshBtn"
+        Me.ScientificButton2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ScientificButton2.Size = New System.Drawing.Size(40, 33)
+        Me.ScientificButton2.TabIndex = 32
+        Me.ScientificButton2.Text = "cosh"
         'SinhBtn
-        Me.SinhBtn.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.SinhBtn.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SinhBtn.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SinhBtn.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SinhBtn.Location = New System.Drawing.Point(408, 160)
-        Me.SinhBtn.Name = "SinhBtn"
-        Me.SinhBtn.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SinhBtn.Size = New System.Drawing.Size(40, 33)
-        Me.SinhBtn.TabIndex = 30
-        Me.SinhBtn.Text = "sinh"
+        Me.ScientificButton1.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ScientificButton1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ScientificButton1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ScientificButton1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ScientificButton1.Location = New System.Drawing.Point(408, 160)
+        Me.ScientificButton1.Name = "SinhBtn"
+        Me.ScientificButton1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ScientificButton1.Size = New System.Drawing.Size(40, 33)
+        Me.ScientificButton1.TabIndex = 30
+        Me.ScientificButton1.Text = "sinh"
         'ReciprocalButton
         Me.ReciprocalButton.BackColor = System.Drawing.Color.LightSteelBlue
         Me.ReciprocalButton.Cursor = System.Windows.Forms.Cursors.Default
@@ -425,27 +426,27 @@ Partial Public Class MainForm
         Me.Memory1InButton.Size = New System.Drawing.Size(64, 17)
         Me.Memory1InButton.TabIndex = 47
         'TanBtn
-        Me.TanBtn.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.TanBtn.Cursor = System.Windows.Forms.Cursors.Default
-        Me.TanBtn.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TanBtn.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.TanBtn.Location = New System.Drawing.Point(360, 240)
-        Me.TanBtn.Name = "TanBtn"
-        Me.TanBtn.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TanBtn.Size = New System.Drawing.Size(40, 33)
-        Me.TanBtn.TabIndex = 33
-        Me.TanBtn.Text = "tan"
+        Me.TanButton.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.TanButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.TanButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TanButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.TanButton.Location = New System.Drawing.Point(360, 240)
+        Me.TanButton.Name = "TanBtn"
+        Me.TanButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TanButton.Size = New System.Drawing.Size(40, 33)
+        Me.TanButton.TabIndex = 33
+        Me.TanButton.Text = "tan"
         'CosBtn
-        Me.CosBtn.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.CosBtn.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CosBtn.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CosBtn.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CosBtn.Location = New System.Drawing.Point(360, 200)
-        Me.CosBtn.Name = "CosBtn"
-        Me.CosBtn.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CosBtn.Size = New System.Drawing.Size(40, 33)
-        Me.CosBtn.TabIndex = 31
-        Me.CosBtn.Text = "cos"
+        Me.CosButton.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.CosButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.CosButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CosButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.CosButton.Location = New System.Drawing.Point(360, 200)
+        Me.CosButton.Name = "CosBtn"
+        Me.CosButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.CosButton.Size = New System.Drawing.Size(40, 33)
+        Me.CosButton.TabIndex = 31
+        Me.CosButton.Text = "cos"
         'SinButton
         Me.SinButton.BackColor = System.Drawing.Color.LightSteelBlue
         Me.SinButton.Cursor = System.Windows.Forms.Cursors.Default
@@ -526,115 +527,115 @@ Partial Public Class MainForm
         Me.ClearButton.Text = "C"
         Me.ToolTip1.SetToolTip(Me.ClearButton, "Clear")
         'Digit9
-        Me.Digit9.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit9.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit9.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit9.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit9.Location = New System.Drawing.Point(88, 120)
-        Me.Digit9.Name = "Digit9"
-        Me.Digit9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit9.Size = New System.Drawing.Size(32, 32)
-        Me.Digit9.TabIndex = 12
-        Me.Digit9.Text = "9"
+        Me.Digit9Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit9Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit9Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit9Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit9Button.Location = New System.Drawing.Point(88, 120)
+        Me.Digit9Button.Name = "Digit9"
+        Me.Digit9Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit9Button.Size = New System.Drawing.Size(32, 32)
+        Me.Digit9Button.TabIndex = 12
+        Me.Digit9Button.Text = "9"
         'Digit8
-        Me.Digit8.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit8.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit8.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit8.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit8.Location = New System.Drawing.Point(48, 120)
-        Me.Digit8.Name = "Digit8"
-        Me.Digit8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit8.Size = New System.Drawing.Size(33, 33)
-        Me.Digit8.TabIndex = 11
-        Me.Digit8.Text = "8"
+        Me.Digit8Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit8Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit8Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit8Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit8Button.Location = New System.Drawing.Point(48, 120)
+        Me.Digit8Button.Name = "Digit8"
+        Me.Digit8Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit8Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit8Button.TabIndex = 11
+        Me.Digit8Button.Text = "8"
         'Digit7
-        Me.Digit7.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit7.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit7.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit7.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit7.Location = New System.Drawing.Point(8, 120)
-        Me.Digit7.Name = "Digit7"
-        Me.Digit7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit7.Size = New System.Drawing.Size(33, 33)
-        Me.Digit7.TabIndex = 10
-        Me.Digit7.Text = "7"
+        Me.Digit7Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit7Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit7Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit7Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit7Button.Location = New System.Drawing.Point(8, 120)
+        Me.Digit7Button.Name = "Digit7"
+        Me.Digit7Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit7Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit7Button.TabIndex = 10
+        Me.Digit7Button.Text = "7"
         'Digit6
-        Me.Digit6.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit6.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit6.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit6.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit6.Location = New System.Drawing.Point(88, 160)
-        Me.Digit6.Name = "Digit6"
-        Me.Digit6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit6.Size = New System.Drawing.Size(33, 33)
-        Me.Digit6.TabIndex = 9
-        Me.Digit6.Text = "6"
+        Me.Digit6Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit6Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit6Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit6Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit6Button.Location = New System.Drawing.Point(88, 160)
+        Me.Digit6Button.Name = "Digit6"
+        Me.Digit6Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit6Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit6Button.TabIndex = 9
+        Me.Digit6Button.Text = "6"
         'Digit5
-        Me.Digit5.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit5.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit5.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit5.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit5.Location = New System.Drawing.Point(48, 160)
-        Me.Digit5.Name = "Digit5"
-        Me.Digit5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit5.Size = New System.Drawing.Size(33, 33)
-        Me.Digit5.TabIndex = 8
-        Me.Digit5.Text = "5"
+        Me.Digit5Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit5Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit5Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit5Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit5Button.Location = New System.Drawing.Point(48, 160)
+        Me.Digit5Button.Name = "Digit5"
+        Me.Digit5Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit5Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit5Button.TabIndex = 8
+        Me.Digit5Button.Text = "5"
         'Digit4
-        Me.Digit4.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit4.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit4.Location = New System.Drawing.Point(8, 160)
-        Me.Digit4.Name = "Digit4"
-        Me.Digit4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit4.Size = New System.Drawing.Size(33, 33)
-        Me.Digit4.TabIndex = 7
-        Me.Digit4.Text = "4"
+        Me.Digit4Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit4Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit4Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit4Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit4Button.Location = New System.Drawing.Point(8, 160)
+        Me.Digit4Button.Name = "Digit4"
+        Me.Digit4Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit4Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit4Button.TabIndex = 7
+        Me.Digit4Button.Text = "4"
         'Digit3
-        Me.Digit3.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit3.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit3.Location = New System.Drawing.Point(88, 200)
-        Me.Digit3.Name = "Digit3"
-        Me.Digit3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit3.Size = New System.Drawing.Size(33, 33)
-        Me.Digit3.TabIndex = 6
-        Me.Digit3.Text = "3"
+        Me.Digit3Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit3Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit3Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit3Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit3Button.Location = New System.Drawing.Point(88, 200)
+        Me.Digit3Button.Name = "Digit3"
+        Me.Digit3Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit3Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit3Button.TabIndex = 6
+        Me.Digit3Button.Text = "3"
         'Digit2
-        Me.Digit2.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit2.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit2.Location = New System.Drawing.Point(48, 200)
-        Me.Digit2.Name = "Digit2"
-        Me.Digit2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit2.Size = New System.Drawing.Size(33, 33)
-        Me.Digit2.TabIndex = 5
-        Me.Digit2.Text = "2"
+        Me.Digit2Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit2Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit2Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit2Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit2Button.Location = New System.Drawing.Point(48, 200)
+        Me.Digit2Button.Name = "Digit2"
+        Me.Digit2Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit2Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit2Button.TabIndex = 5
+        Me.Digit2Button.Text = "2"
         'Digit1
-        Me.Digit1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit1.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit1.Location = New System.Drawing.Point(8, 200)
-        Me.Digit1.Name = "Digit1"
-        Me.Digit1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit1.Size = New System.Drawing.Size(33, 33)
-        Me.Digit1.TabIndex = 4
-        Me.Digit1.Text = "1"
+        Me.Digit1Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit1Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit1Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit1Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit1Button.Location = New System.Drawing.Point(8, 200)
+        Me.Digit1Button.Name = "Digit1"
+        Me.Digit1Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit1Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit1Button.TabIndex = 4
+        Me.Digit1Button.Text = "1"
         'Digit0
-        Me.Digit0.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Digit0.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Digit0.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Digit0.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Digit0.Location = New System.Drawing.Point(8, 240)
-        Me.Digit0.Name = "Digit0"
-        Me.Digit0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Digit0.Size = New System.Drawing.Size(33, 33)
-        Me.Digit0.TabIndex = 1
-        Me.Digit0.Text = "0"
+        Me.Digit0Button.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Digit0Button.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Digit0Button.Font = New System.Drawing.Font("Book Antiqua", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Digit0Button.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Digit0Button.Location = New System.Drawing.Point(8, 240)
+        Me.Digit0Button.Name = "Digit0"
+        Me.Digit0Button.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Digit0Button.Size = New System.Drawing.Size(33, 33)
+        Me.Digit0Button.TabIndex = 1
+        Me.Digit0Button.Text = "0"
         'PiButton
         Me.PiButton.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PiButton.Cursor = System.Windows.Forms.Cursors.Default
@@ -746,16 +747,16 @@ Partial Public Class MainForm
         Me.Mem1Display.Size = New System.Drawing.Size(136, 17)
         Me.Mem1Display.TabIndex = 32
         'Display
-        Me.Display.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(250, Byte), Integer))
-        Me.Display.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Display.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Display.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Display.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Display.Location = New System.Drawing.Point(8, 82)
-        Me.Display.Name = "Display"
-        Me.Display.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Display.Size = New System.Drawing.Size(216, 25)
-        Me.Display.TabIndex = 0
+        Me.DisplayLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(250, Byte), Integer))
+        Me.DisplayLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.DisplayLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DisplayLabel.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DisplayLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.DisplayLabel.Location = New System.Drawing.Point(8, 82)
+        Me.DisplayLabel.Name = "Display"
+        Me.DisplayLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DisplayLabel.Size = New System.Drawing.Size(216, 25)
+        Me.DisplayLabel.TabIndex = 0
         'CalcMainMenu
         Me.CalcMainMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuFile, Me.MenuApplication, Me.MenuMode, Me.MenuOptions, Me.MenuHelp, Me._MenuItem})
         'MenuFile
@@ -783,18 +784,18 @@ Partial Public Class MainForm
         Me.MenuApplicationQuadratic.Text = "Quadratic"
         'MenuMode
         Me.MenuMode.Index = 2
-        Me.MenuMode.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuModeBasic, Me.MenuModeAdvanced, Me.MenuModeScientific, Me.FunctionMiniModeMenuItem})
+        Me.MenuMode.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.StandardModeMenuItem, Me.FullModeMenuItem, Me.ScientificModeMenuItem, Me.FunctionMiniModeMenuItem})
         Me.MenuMode.Text = "Mode"
         'MenuModeBasic
-        Me.MenuModeBasic.Index = 0
-        Me.MenuModeBasic.Text = "Basic"
+        Me.StandardModeMenuItem.Index = 0
+        Me.StandardModeMenuItem.Text = "Basic"
         'MenuModeAdvanced
-        Me.MenuModeAdvanced.Index = 1
-        Me.MenuModeAdvanced.Text = "Advanced"
-        Me.MenuModeAdvanced.Visible = False
+        Me.FullModeMenuItem.Index = 1
+        Me.FullModeMenuItem.Text = "Advanced"
+        Me.FullModeMenuItem.Visible = False
         'MenuModeScientific
-        Me.MenuModeScientific.Index = 2
-        Me.MenuModeScientific.Text = "Scientific"
+        Me.ScientificModeMenuItem.Index = 2
+        Me.ScientificModeMenuItem.Text = "Scientific"
         'FunctionMiniModeMenuItem
         Me.FunctionMiniModeMenuItem.Index = 3
         Me.FunctionMiniModeMenuItem.Text = "Mini Mode"
@@ -859,13 +860,13 @@ Partial Public Class MainForm
         Me.Label2.TabIndex = 62
         Me.Label2.Text = "M2"
         'AddBtn
-        Me.AddBtn.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.AddBtn.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddBtn.Location = New System.Drawing.Point(224, 120)
-        Me.AddBtn.Name = "AddBtn"
-        Me.AddBtn.Size = New System.Drawing.Size(33, 33)
-        Me.AddBtn.TabIndex = 16
-        Me.AddBtn.Text = "+"
+        Me.AddButton.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.AddButton.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddButton.Location = New System.Drawing.Point(224, 120)
+        Me.AddButton.Name = "AddBtn"
+        Me.AddButton.Size = New System.Drawing.Size(33, 33)
+        Me.AddButton.TabIndex = 16
+        Me.AddButton.Text = "+"
         'HelpProvider
         Me.HelpProvider.HelpNamespace = "/Calculator.chm"
         'Banner
@@ -878,61 +879,65 @@ Partial Public Class MainForm
         Me.Banner.TabStop = False
         'RefreshTimer
         Me.RefreshTimer.Interval = 10000
+        'ScientificPanel
+        Me.ScientificPanel.Location = New System.Drawing.Point(0, 0)
+        Me.ScientificPanel.Name = "ScientificPanel"
+        Me.ScientificPanel.Size = New System.Drawing.Size(562, 281)
         'MainForm
         Me.AutoScale = False
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 15)
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(562, 281)
         Me.Controls.Add(Me.Banner)
-        Me.Controls.Add(Me.AddBtn)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.AddButton)
+        Me.ScientificPanel.Controls.Add(Me.Label2)
+        Me.ScientificPanel.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.HistoryBox)
-        Me.Controls.Add(Me.LightSpeedButton)
-        Me.Controls.Add(Me.FineStructureButton)
-        Me.Controls.Add(Me.RydbergButton)
-        Me.Controls.Add(Me.BohrButton)
-        Me.Controls.Add(Me.GravitationButton)
+        Me.ScientificPanel.Controls.Add(Me.LightSpeedButton)
+        Me.ScientificPanel.Controls.Add(Me.FineStructureButton)
+        Me.ScientificPanel.Controls.Add(Me.RydbergButton)
+        Me.ScientificPanel.Controls.Add(Me.BohrButton)
+        Me.ScientificPanel.Controls.Add(Me.GravitationButton)
         Me.Controls.Add(Me.NaturalLogButton)
         Me.Controls.Add(Me.PowerTenButton)
-        Me.Controls.Add(Me.Mu0Button)
-        Me.Controls.Add(Me.AtomicMassButton)
-        Me.Controls.Add(Me.AvogadroButton)
-        Me.Controls.Add(Me.Epsilon0Button)
-        Me.Controls.Add(Me.ElectronChargeButton)
-        Me.Controls.Add(Me.HBarButton)
-        Me.Controls.Add(Me.BoltzmannButton)
+        Me.ScientificPanel.Controls.Add(Me.Mu0Button)
+        Me.ScientificPanel.Controls.Add(Me.AtomicMassButton)
+        Me.ScientificPanel.Controls.Add(Me.AvogadroButton)
+        Me.ScientificPanel.Controls.Add(Me.Epsilon0Button)
+        Me.ScientificPanel.Controls.Add(Me.ElectronChargeButton)
+        Me.ScientificPanel.Controls.Add(Me.HBarButton)
+        Me.ScientificPanel.Controls.Add(Me.BoltzmannButton)
         Me.Controls.Add(Me.PowerButton)
-        Me.Controls.Add(Me.InverseButton)
-        Me.Controls.Add(Me.TanhBtn)
-        Me.Controls.Add(Me.CoshBtn)
-        Me.Controls.Add(Me.SinhBtn)
+        Me.ScientificPanel.Controls.Add(Me.InverseButton)
+        Me.ScientificPanel.Controls.Add(Me.ScientificButton3)
+        Me.ScientificPanel.Controls.Add(Me.ScientificButton2)
+        Me.ScientificPanel.Controls.Add(Me.ScientificButton1)
         Me.Controls.Add(Me.ReciprocalButton)
         Me.Controls.Add(Me.BackspaceButton)
         Me.Controls.Add(Me.PreviousAnswerButton)
-        Me.Controls.Add(Me.Memory2RecallButton)
-        Me.Controls.Add(Me.Memory1RecallButton)
-        Me.Controls.Add(Me.Memory2InButton)
+        Me.ScientificPanel.Controls.Add(Me.Memory2RecallButton)
+        Me.ScientificPanel.Controls.Add(Me.Memory1RecallButton)
+        Me.ScientificPanel.Controls.Add(Me.Memory2InButton)
         Me.Controls.Add(Me.Memory1InButton)
-        Me.Controls.Add(Me.TanBtn)
-        Me.Controls.Add(Me.CosBtn)
-        Me.Controls.Add(Me.SinButton)
-        Me.Controls.Add(Me.CubeRootButton)
-        Me.Controls.Add(Me.CubedButton)
-        Me.Controls.Add(Me.SquareRootButton)
+        Me.ScientificPanel.Controls.Add(Me.TanButton)
+        Me.ScientificPanel.Controls.Add(Me.CosButton)
+        Me.ScientificPanel.Controls.Add(Me.SinButton)
+        Me.ScientificPanel.Controls.Add(Me.CubeRootButton)
+        Me.ScientificPanel.Controls.Add(Me.CubedButton)
+        Me.ScientificPanel.Controls.Add(Me.SquareRootButton)
         Me.Controls.Add(Me.AllClearButton)
         Me.Controls.Add(Me.PlusMinusButton)
         Me.Controls.Add(Me.ClearButton)
-        Me.Controls.Add(Me.Digit9)
-        Me.Controls.Add(Me.Digit8)
-        Me.Controls.Add(Me.Digit7)
-        Me.Controls.Add(Me.Digit6)
-        Me.Controls.Add(Me.Digit5)
-        Me.Controls.Add(Me.Digit4)
-        Me.Controls.Add(Me.Digit3)
-        Me.Controls.Add(Me.Digit2)
-        Me.Controls.Add(Me.Digit1)
-        Me.Controls.Add(Me.Digit0)
+        Me.Controls.Add(Me.Digit9Button)
+        Me.Controls.Add(Me.Digit8Button)
+        Me.Controls.Add(Me.Digit7Button)
+        Me.Controls.Add(Me.Digit6Button)
+        Me.Controls.Add(Me.Digit5Button)
+        Me.Controls.Add(Me.Digit4Button)
+        Me.Controls.Add(Me.Digit3Button)
+        Me.Controls.Add(Me.Digit2Button)
+        Me.Controls.Add(Me.Digit1Button)
+        Me.Controls.Add(Me.Digit0Button)
         Me.Controls.Add(Me.PiButton)
         Me.Controls.Add(Me.ExponentButton)
         Me.Controls.Add(Me.SquaredButton)
@@ -941,9 +946,10 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.DivideButton)
         Me.Controls.Add(Me.MultiplyButton)
         Me.Controls.Add(Me.SubtractButton)
-        Me.Controls.Add(Me.Mem2Display)
-        Me.Controls.Add(Me.Mem1Display)
-        Me.Controls.Add(Me.Display)
+        Me.ScientificPanel.Controls.Add(Me.Mem2Display)
+        Me.ScientificPanel.Controls.Add(Me.Mem1Display)
+        Me.Controls.Add(Me.DisplayLabel)
+        Me.Controls.Add(Me.ScientificPanel)
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle

@@ -179,7 +179,7 @@ Partial Public Class MainForm
         CalculatorEngine.ResultShown = True
     End Sub
 
-    Private Sub OnKeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnKeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' This runs for every key, including Backspace and operators, so any key after a result
         ' first empties the display.
         If CalculatorEngine.ClearOnInput = True Then
@@ -349,6 +349,8 @@ Partial Public Class MainForm
     End Sub
 
 
+    Public Declare Function LockWindowUpdate Lib "user32" (ByVal hWnd As IntPtr) As Long
+
     Sub LockWindow(ByVal hWnd As IntPtr, ByVal blnValue As Boolean)
         If blnValue = False Then
             ' Passing IntPtr.Zero releases whichever window is locked.
@@ -359,7 +361,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub OnToggleBannerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannerTimer.Tick
+    Private Sub OnToggleBannerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
 
         Dim [assembly] As System.Reflection.Assembly = Me.GetType().Assembly
         Dim rm As System.Resources.ResourceManager
@@ -401,8 +403,176 @@ Partial Public Class MainForm
         System.Diagnostics.Process.Start("http://www.calculator-home.example")
     End Sub
 
-    Private Sub OnClearHistoryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearHistoryButton.Click
+    Private Sub OnClearHistoryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearHistoryMenuItem.Click
         ' Only the history text is cleared. The engine state and the display are kept.
         HistoryBox.Text = ""
+    End Sub
+
+    Private _memory1 As Double
+    Private _memory2 As Double
+
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ApplyButtonImageFilter()
+        RefreshTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' A Bitmap copy of the image with its corner colour made transparent, so the button's own
+    ''' BackColor shows through. No image gives Nothing.
+    ''' </summary>
+    Private Function FilterButtonImage(ByVal image As Image, ByVal button As Button) As Bitmap
+        If image Is Nothing Then Return Nothing
+        Dim filtered As New Bitmap(image)
+        filtered.MakeTransparent(filtered.GetPixel(0, 0))
+        Return filtered
+    End Function
+
+    Private Sub OnDigitClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Digit0Button.Click, Digit1Button.Click, Digit2Button.Click, Digit3Button.Click, Digit4Button.Click, Digit5Button.Click, Digit6Button.Click, Digit7Button.Click, Digit8Button.Click, Digit9Button.Click
+        ' As OnKeyPress: the first digit after a finished result starts a new entry.
+        If CalculatorEngine.ClearOnInput = True Then
+            DisplayLabel.Text = ""
+            CalculatorEngine.ClearOnInput = False
+        End If
+        CalculatorEngine.ResultShown = False
+        DisplayLabel.Text = DisplayLabel.Text & CType(eventSender, Button).Text
+    End Sub
+
+    Private Sub OnAddClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AddButton.Click
+        CalculatorEngine.SetOperator("+")
+    End Sub
+
+    Private Sub OnSubtractClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SubtractButton.Click
+        CalculatorEngine.SetOperator("-")
+    End Sub
+
+    Private Sub OnMultiplyClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MultiplyButton.Click
+        CalculatorEngine.SetOperator("*")
+    End Sub
+
+    Private Sub OnDivideClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DivideButton.Click
+        CalculatorEngine.SetOperator("/")
+    End Sub
+
+    Private Sub OnPowerClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PowerButton.Click
+        CalculatorEngine.SetOperator("^")
+    End Sub
+
+    Private Sub OnEqualsClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EqualsButton.Click
+        CalculatorEngine.Evaluate()
+    End Sub
+
+    Private Sub OnExponentClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ExponentButton.Click
+        CalculatorEngine.ShowResult(Math.Exp(Val(DisplayLabel.Text)))
+    End Sub
+
+    Private Sub OnFunctionClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SinButton.Click, CosButton.Click, TanButton.Click, ScientificButton1.Click, ScientificButton2.Click, ScientificButton3.Click, SquaredButton.Click, CubedButton.Click, SquareRootButton.Click, CubeRootButton.Click, NaturalLogButton.Click
+        Dim x As Double = Val(DisplayLabel.Text)
+        ' The trig buttons take and give degrees while Options > Degrees (MenuOption1) is checked.
+        Dim radiansPerUnit As Double = 1
+        If MenuOption1.Checked Then radiansPerUnit = Math.PI / 180
+        Dim inverse As Boolean = CalculatorEngine.InverseActive
+        Dim result As Double
+        Select Case True
+            Case eventSender Is SinButton : result = If(inverse, Math.Asin(x) / radiansPerUnit, Math.Sin(x * radiansPerUnit))
+            Case eventSender Is CosButton : result = If(inverse, Math.Acos(x) / radiansPerUnit, Math.Cos(x * radiansPerUnit))
+            Case eventSender Is TanButton : result = If(inverse, Math.Atan(x) / radiansPerUnit, Math.Tan(x * radiansPerUnit))
+            Case eventSender Is ScientificButton1 : result = Math.Sinh(x)
+            Case eventSender Is ScientificButton2 : result = Math.Cosh(x)
+            Case eventSender Is ScientificButton3 : result = Math.Tanh(x)
+            Case eventSender Is SquaredButton : result = x ^ 2
+            Case eventSender Is CubedButton : result = x ^ 3
+            Case eventSender Is SquareRootButton : result = Math.Sqrt(x)
+            ' A negative base to the power 1/3 gives NaN, so the sign is taken out first.
+            Case eventSender Is CubeRootButton : result = Math.Sign(x) * Math.Abs(x) ^ (1 / 3)
+            Case eventSender Is NaturalLogButton : result = Math.Log(x)
+        End Select
+        CalculatorEngine.ShowResult(result)
+    End Sub
+
+    Private Sub OnConstantClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BohrButton.Click, GravitationButton.Click, Mu0Button.Click, AtomicMassButton.Click, AvogadroButton.Click, Epsilon0Button.Click, ElectronChargeButton.Click, HBarButton.Click, BoltzmannButton.Click, LightSpeedButton.Click, FineStructureButton.Click, RydbergButton.Click
+        ' CODATA 2002 values; the unified mass unit is the figure UnitConverter uses.
+        Dim constant As Double
+        Select Case True
+            Case eventSender Is BohrButton : constant = 9.27400949E-24
+            Case eventSender Is GravitationButton : constant = 6.6742E-11
+            Case eventSender Is Mu0Button : constant = 0.0000012566370614
+            Case eventSender Is AtomicMassButton : constant = 1.66043E-27
+            Case eventSender Is AvogadroButton : constant = 6.0221415E+23
+            Case eventSender Is Epsilon0Button : constant = 0.000000000008854187817
+            Case eventSender Is ElectronChargeButton : constant = 1.60217653E-19
+            Case eventSender Is HBarButton : constant = 1.05457168E-34
+            Case eventSender Is BoltzmannButton : constant = 1.3806505E-23
+            Case eventSender Is LightSpeedButton : constant = 299792458
+            Case eventSender Is FineStructureButton : constant = 0.007297352568
+            Case eventSender Is RydbergButton : constant = 10973731.568525
+        End Select
+        ' As OnPiClicked: the entry times the constant, and an empty entry gives the constant.
+        CalculatorEngine.ResultShown = False
+        If CalculatorEngine.ClearOnInput = True Then DisplayLabel.Text = ""
+        If DisplayLabel.Text = "-" Then DisplayLabel.Text = "-1"
+        If DisplayLabel.Text = "" Then DisplayLabel.Text = "1"
+        DisplayLabel.Text = CStr(Val(DisplayLabel.Text) * constant)
+        CalculatorEngine.ClearOnInput = True
+    End Sub
+
+    Private Sub OnMemoryClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Memory1InButton.Click, Memory1RecallButton.Click, Memory2InButton.Click, Memory2RecallButton.Click
+        Select Case True
+            Case eventSender Is Memory1InButton
+                _memory1 = Val(DisplayLabel.Text)
+                Mem1Display.Text = CStr(_memory1)
+            Case eventSender Is Memory2InButton
+                _memory2 = Val(DisplayLabel.Text)
+                Mem2Display.Text = CStr(_memory2)
+            Case eventSender Is Memory1RecallButton
+                DisplayLabel.Text = CStr(_memory1)
+            Case eventSender Is Memory2RecallButton
+                DisplayLabel.Text = CStr(_memory2)
+        End Select
+    End Sub
+
+    Private Sub OnModeSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StandardModeMenuItem.Click, ScientificModeMenuItem.Click
+        FunctionMiniModeMenuItem.Checked = False
+        StandardModeMenuItem.Checked = sender Is StandardModeMenuItem
+        ScientificModeMenuItem.Checked = sender Is ScientificModeMenuItem
+        FullModeMenuItem.Checked = False
+        If sender Is StandardModeMenuItem Then
+            ShowBasicLayout()
+        Else
+            ShowScientificLayout()
+            ' ShowBasicLayout shrinks the window; this gives back the designer's size.
+            Me.ClientSize = New System.Drawing.Size(562, 281)
+        End If
+    End Sub
+
+    Private Sub OnAngleUnitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOption1.Click, MenuOption2.Click
+        MenuOption1.Checked = sender Is MenuOption1
+        MenuOption2.Checked = sender Is MenuOption2
+    End Sub
+
+    ''' <summary>
+    ''' File > Menu and the Application items hand over as MenuForm does: this window's flag off,
+    ''' the chosen window's flag on, LoopAgain, then Hide.
+    ''' </summary>
+    Private Sub OnOpenWindowClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFileMenu.Click, MenuApplicationConversions.Click, MenuApplicationLinear.Click, MenuApplicationQuadratic.Click
+        Startup.ShowOptionsDialog = False
+        Startup.ShowMainDialog = sender Is MenuFileMenu
+        Startup.ShowConfigDialog = sender Is MenuApplicationConversions
+        Startup.ShowHelpDialog = sender Is MenuApplicationLinear
+        Startup.ShowLoginDialog = sender Is MenuApplicationQuadratic
+        Startup.LoopAgain = True
+        Me.Hide()
+    End Sub
+
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFileQuit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub OnHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelpAbout.Click, HelpVersionMenuItem.Click, HelpContentsMenuItem.Click, HelpIndexMenuItem.Click
+        Select Case True
+            Case sender Is MenuHelpAbout : Startup.SplashScreen.ShowDialog(Me)
+            Case sender Is HelpVersionMenuItem : Startup.ErrorDialogInstance.ShowDialog(Me)
+            Case sender Is HelpContentsMenuItem : Help.ShowHelp(Me, HelpProvider.HelpNamespace)
+            Case sender Is HelpIndexMenuItem : Help.ShowHelpIndex(Me, HelpProvider.HelpNamespace)
+        End Select
     End Sub
 End Class

@@ -62,6 +62,53 @@ Partial Public Class MainForm
     Public WithEvents FineStructureButton As System.Windows.Forms.Button
     Public WithEvents RydbergButton As System.Windows.Forms.Button
     Friend WithEvents ClearHistoryMenuItem As System.Windows.Forms.MenuItem
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents HistoryBox As System.Windows.Forms.RichTextBox
+    Public WithEvents DisplayLabel As System.Windows.Forms.Label
+    Public WithEvents Mem1Display As System.Windows.Forms.Label
+    Public WithEvents Mem2Display As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Digit0Button As System.Windows.Forms.Button
+    Public WithEvents Digit1Button As System.Windows.Forms.Button
+    Public WithEvents Digit2Button As System.Windows.Forms.Button
+    Public WithEvents Digit3Button As System.Windows.Forms.Button
+    Public WithEvents Digit4Button As System.Windows.Forms.Button
+    Public WithEvents Digit5Button As System.Windows.Forms.Button
+    Public WithEvents Digit6Button As System.Windows.Forms.Button
+    Public WithEvents Digit7Button As System.Windows.Forms.Button
+    Public WithEvents Digit8Button As System.Windows.Forms.Button
+    Public WithEvents Digit9Button As System.Windows.Forms.Button
+    Public WithEvents AddButton As System.Windows.Forms.Button
+    Public WithEvents CosButton As System.Windows.Forms.Button
+    Public WithEvents TanButton As System.Windows.Forms.Button
+    Public WithEvents ScientificButton1 As System.Windows.Forms.Button
+    Public WithEvents ScientificButton2 As System.Windows.Forms.Button
+    Public WithEvents ScientificButton3 As System.Windows.Forms.Button
+    Friend WithEvents ScientificPanel As System.Windows.Forms.Panel
+    Friend WithEvents CalcMainMenu As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuFile As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFileMenu As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFileQuit As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuApplication As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuApplicationConversions As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuApplicationLinear As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuApplicationQuadratic As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuMode As System.Windows.Forms.MenuItem
+    Friend WithEvents StandardModeMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FullModeMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents ScientificModeMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuOptions As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuOption1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuOption2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuHelpAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents _MenuItem As System.Windows.Forms.MenuItem
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 #End Region
 
 End Class

@@ -7,12 +7,13 @@ Friend Class MenuForm
 		' These three are wired here rather than with Handles; adding a Handles clause too would
 		' run the handler twice per click.
 		AddHandler ConvertButton.Click, AddressOf ConvertButton_Click
-		AddHandler CalcButton.Click, AddressOf CalcButton_Click
+		AddHandler CalcButton.Click, AddressOf SelectCalculator
 		AddHandler LinearButton.Click, AddressOf LinearButton_Click
 	End Sub
 
 	Private Sub SelectCalculator(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 
+		Startup.ShowOptionsDialog = True
 		Startup.LoopAgain = True
 		Startup.ShowConfigDialog = False
 		Startup.ShowMainDialog = False
@@ -22,8 +23,27 @@ Friend Class MenuForm
 	'***************************QUADRATIC EQUATION SOLVER BUTTON**************************
 	Private Sub QuadraticButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles QuadraticButton.Click
 
-		' Same flags as SelectCalculator plus ShowLoginDialog; Hide keeps this instance for reuse.
+		' As SelectCalculator, but with ShowLoginDialog; Hide keeps this instance for reuse.
 		Startup.ShowLoginDialog = True
+		Startup.LoopAgain = True
+		Startup.ShowConfigDialog = False
+		Startup.ShowMainDialog = False
+
+		Me.Hide()
+	End Sub
+	'***************************UNIT CONVERTER BUTTON**************************************
+	Private Sub ConvertButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+		Startup.ShowConfigDialog = True
+		Startup.LoopAgain = True
+		Startup.ShowMainDialog = False
+
+		Me.Hide()
+	End Sub
+	'***************************LINEAR EQUATION SOLVER BUTTON******************************
+	Private Sub LinearButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+		Startup.ShowHelpDialog = True
 		Startup.LoopAgain = True
 		Startup.ShowConfigDialog = False
 		Startup.ShowMainDialog = False

@@ -13,7 +13,7 @@ Friend Module Startup
     Function GetBaseDirectory() As String
         Return AppDomain.CurrentDomain.BaseDirectory
     End Function
-    <STAThread()> Sub Run()
+    <STAThread()> Sub Main()
         ShowMainDialog = True
         ShowConfigDialog = False
         ShowOptionsDialog = False
