@@ -23,14 +23,14 @@ Friend Module Startup
         ShowHelpDialog = False
         ' Each window is modal, so they open one after another in this fixed order.
         Do
-            ' Cleared every pass, so the loop ends unless a window below sets LoopAgain again
-            ' before closing.
+            ' Cleared every pass and before each window it shows, so the loop ends unless the
+            ' window shown last sets LoopAgain again before closing.
             LoopAgain = False
             If ShowMainDialog = True Then MainDialogInstance.ShowDialog()
-            If ShowOptionsDialog = True Then OptionsDialogInstance.ShowDialog()
-            If ShowConfigDialog = True Then ConfigDialogInstance.ShowDialog()
-            If ShowLoginDialog = True Then LoginDialogInstance.ShowDialog()
-            If ShowHelpDialog = True Then HelpDialogInstance.ShowDialog()
+            If ShowOptionsDialog = True Then LoopAgain = False : OptionsDialogInstance.ShowDialog()
+            If ShowConfigDialog = True Then LoopAgain = False : ConfigDialogInstance.ShowDialog()
+            If ShowLoginDialog = True Then LoopAgain = False : LoginDialogInstance.ShowDialog()
+            If ShowHelpDialog = True Then LoopAgain = False : HelpDialogInstance.ShowDialog()
         Loop Until LoopAgain = False
     End Sub
 End Module
