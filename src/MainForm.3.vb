@@ -569,7 +569,10 @@ Partial Public Class MainForm
 
     Private Sub OnHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelpAbout.Click, HelpVersionMenuItem.Click, HelpContentsMenuItem.Click, HelpIndexMenuItem.Click
         Select Case True
-            Case sender Is MenuHelpAbout : Startup.SplashScreen.ShowDialog(Me)
+            Case sender Is MenuHelpAbout
+                Startup.SplashScreen.ShowDialog(Me)
+                ' The About box closes by hiding, and Mono then leaves its owner disabled.
+                Me.Enabled = True
             Case sender Is HelpVersionMenuItem : Startup.ErrorDialogInstance.ShowDialog(Me)
             Case sender Is HelpContentsMenuItem : Help.ShowHelp(Me, HelpProvider.HelpNamespace)
             Case sender Is HelpIndexMenuItem : Help.ShowHelpIndex(Me, HelpProvider.HelpNamespace)
