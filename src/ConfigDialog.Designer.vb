@@ -142,6 +142,7 @@ Partial Class ConfigDialog
 		'
 		'ConfigDialog
 		'
+		Me.AutoScale = False
 		Me.AutoScaleBaseSize = New System.Drawing.Size(6, 15)
 		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer))
 		Me.ClientSize = New System.Drawing.Size(402, 250)

@@ -233,6 +233,7 @@ Partial Class HelpDialog
 		'
 		'HelpDialog
 		'
+		Me.AutoScale = False
 		Me.AutoScaleBaseSize = New System.Drawing.Size(6, 15)
 		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer))
 		Me.ClientSize = New System.Drawing.Size(402, 266)

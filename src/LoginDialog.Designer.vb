@@ -133,6 +133,7 @@ Partial Class LoginDialog
 		'
 		'LoginDialog
 		'
+		Me.AutoScale = False
 		Me.AutoScaleBaseSize = New System.Drawing.Size(6, 15)
 		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(250, Byte), Integer))
 		Me.ClientSize = New System.Drawing.Size(402, 210)
