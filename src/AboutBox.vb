@@ -66,6 +66,8 @@ Public Class AboutBox
 		Dim man As System.Resources.ResourceManager = New System.Resources.ResourceManager("Calculator_Project_V2.CalcResources", assembly)
 		Sponsor = CType(man.GetObject("Sponsor About"), Image)
 
+		' The view loaded before is let go, so switching back and forth holds one picture.
+		If Me.BackgroundImage IsNot Nothing Then Me.BackgroundImage.Dispose()
 		Me.BackgroundImage = Sponsor
 
 		Me.RenvetoLink.Visible = False
@@ -87,6 +89,8 @@ Public Class AboutBox
 		assembly = Me.GetType.Assembly
 		Dim man As System.Resources.ResourceManager = New System.Resources.ResourceManager("Calculator_Project_V2.CalcResources", assembly)
 		Back = CType(man.GetObject("Background Pic"), Image)
+		' The view loaded before is let go, so switching back and forth holds one picture.
+		If Me.BackgroundImage IsNot Nothing Then Me.BackgroundImage.Dispose()
 		Me.BackgroundImage = Back
 
 		Me.RenvetoLink.Visible = True

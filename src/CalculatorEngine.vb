@@ -67,7 +67,7 @@ Module CalculatorEngine
     ''' Shows a finished value, as OnReciprocalClick does, so the next digit starts a new entry.
     ''' </summary>
     Sub ShowResult(ByVal value As Double)
-        Startup.OptionsDialogInstance.DisplayLabel.Text = CStr(value)
+        Startup.OptionsDialogInstance.DisplayLabel.Text = value.ToString(CultureInfo.InvariantCulture)
         ClearOnInput = True
         ResultShown = True
     End Sub

@@ -18,7 +18,7 @@ Public Class ConfigDialog
 			Case "Mass" : units = New String() {"kilogram", "gram", "tonne", "ounce", "pound", "stone", "ton", "unified mass unit"}
 			Case "Density" : units = New String() {"kg/m³", "kg/cm³", "g/m³", "g/cm³", "pound/foot³", "pound/inch³", "ton/yard³"}
 			Case "Energy" : units = New String() {"joule", "calorie", "BTU", "erg", "electronvolt", "therm", "kilowatt-hour", "ton of oil (TOE)", "ton of TNT (tTNT)"}
-			Case "Power" : units = New String() {"watt", "kilowatt", "megawatt", "mechanical horsepower", "metric horsepower (PS)"}
+			Case "Power" : units = New String() {"watt", "kilowatt", "megawatt", "mechanical horsepower", "metric horsepower (PS)", "BTU per hour", "foot-pound per second"}
 			Case "Force" : units = New String() {"newton", "dyne", "pound force (lbf)", "poundal", "kilopond"}
 			Case "Torque" : units = New String() {"newton metre (N·m)", "pound-force foot (lbf·ft)", "dyne centimetre (dyn·cm)", "kilopond metre (kpm)", "pound-force inch (lbf·in)"}
 			Case "Velocity" : units = New String() {"metre per second (m/s)", "kilometre per hour (km/h)", "mile per hour (mph)", "Mach", "knot"}

@@ -70,7 +70,7 @@ Partial Public Class MainForm
         ' pi and "2" gives 6.283185308.
         If DisplayLabel.Text = "-" Then DisplayLabel.Text = "-1"
         If DisplayLabel.Text = "" Then DisplayLabel.Text = "1"
-        DisplayLabel.Text = CStr(Val(DisplayLabel.Text) * 3.141592654)
+        DisplayLabel.Text = (Val(DisplayLabel.Text) * 3.141592654).ToString(CultureInfo.InvariantCulture)
         ' The product is a finished value, so the next digit replaces it.
         CalculatorEngine.ClearOnInput = True
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class MainForm
     Private Sub OnMemoryShowClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PreviousAnswerButton.Click
         ' The last answer replaces the display, but ClearOnInput is not changed, so later digits
         ' are appended to it.
-        DisplayLabel.Text = CStr(CalculatorEngine.LastAnswer)
+        DisplayLabel.Text = CalculatorEngine.LastAnswer.ToString(CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub OnBackspaceClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackspaceButton.Click
@@ -126,7 +126,7 @@ Partial Public Class MainForm
         Else
             ' Val reads only the leading number, so any trailing text is dropped when the sign
             ' flips.
-            DisplayLabel.Text = CStr(-Val(DisplayLabel.Text))
+            DisplayLabel.Text = (-Val(DisplayLabel.Text)).ToString(CultureInfo.InvariantCulture)
         End If
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public Class MainForm
         ' A zero or empty display is left unchanged, which avoids dividing by zero, but the flags
         ' below are still set.
         If Val(DisplayLabel.Text) <> 0 Then
-            DisplayLabel.Text = CStr(1 / Val(DisplayLabel.Text))
+            DisplayLabel.Text = (1 / Val(DisplayLabel.Text)).ToString(CultureInfo.InvariantCulture)
             Dim remainder As Double
             If Val(DisplayLabel.Text) > 0 Then
                 remainder = Val(DisplayLabel.Text) - Math.Round(Val(DisplayLabel.Text), 6)
@@ -163,14 +163,14 @@ Partial Public Class MainForm
                 ' its 6-decimal rounding is replaced by that rounding. For example, 2.0000000001
                 ' rounds to 2, the remainder 1e-10 is below 2/100000000 = 2e-8, so 2 is shown. For
                 ' 1/3, the remainder 3.3e-7 exceeds 3.3e-9, so all digits stay.
-                If remainder < Val(DisplayLabel.Text) / 100000000 And remainder > 0 Then DisplayLabel.Text = CStr(Math.Round(Val(DisplayLabel.Text), 6))
-                If -remainder < Val(DisplayLabel.Text) / 100000000 And remainder < 0 Then DisplayLabel.Text = CStr(Math.Round(Val(DisplayLabel.Text), 6))
+                If remainder < Val(DisplayLabel.Text) / 100000000 And remainder > 0 Then DisplayLabel.Text = Math.Round(Val(DisplayLabel.Text), 6).ToString(CultureInfo.InvariantCulture)
+                If -remainder < Val(DisplayLabel.Text) / 100000000 And remainder < 0 Then DisplayLabel.Text = Math.Round(Val(DisplayLabel.Text), 6).ToString(CultureInfo.InvariantCulture)
             Else
                 ' For a negative result the threshold Val/100000000 is negative, so the
                 ' comparisons are mirrored to test the same relative closeness.
                 remainder = Val(DisplayLabel.Text) - Math.Round(Val(DisplayLabel.Text), 6)
-                If remainder > Val(DisplayLabel.Text) / 100000000 And remainder < 0 Then DisplayLabel.Text = CStr(Math.Round(Val(DisplayLabel.Text), 6))
-                If -remainder > Val(DisplayLabel.Text) / 100000000 And remainder > 0 Then DisplayLabel.Text = CStr(Math.Round(Val(DisplayLabel.Text), 6))
+                If remainder > Val(DisplayLabel.Text) / 100000000 And remainder < 0 Then DisplayLabel.Text = Math.Round(Val(DisplayLabel.Text), 6).ToString(CultureInfo.InvariantCulture)
+                If -remainder > Val(DisplayLabel.Text) / 100000000 And remainder > 0 Then DisplayLabel.Text = Math.Round(Val(DisplayLabel.Text), 6).ToString(CultureInfo.InvariantCulture)
             End If
         End If
         ' Marks the display as a finished result, so the next digit, point or pi starts a new
@@ -180,9 +180,9 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnKeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        ' This runs for every key, including Backspace and operators, so any key after a result
-        ' first empties the display.
-        If CalculatorEngine.ClearOnInput = True Then
+        ' This runs for every key but the operator, e, = and Enter keys, which work on the result as
+        ' their buttons do, so any other key after a result, Backspace too, first empties the display.
+        If CalculatorEngine.ClearOnInput = True And InStr("+-*/^e=" & vbCr, eventArgs.KeyChar) = 0 Then
             DisplayLabel.Text = ""
             CalculatorEngine.ClearOnInput = False
         End If
@@ -511,7 +511,7 @@ Partial Public Class MainForm
         If CalculatorEngine.ClearOnInput = True Then DisplayLabel.Text = ""
         If DisplayLabel.Text = "-" Then DisplayLabel.Text = "-1"
         If DisplayLabel.Text = "" Then DisplayLabel.Text = "1"
-        DisplayLabel.Text = CStr(Val(DisplayLabel.Text) * constant)
+        DisplayLabel.Text = (Val(DisplayLabel.Text) * constant).ToString(CultureInfo.InvariantCulture)
         CalculatorEngine.ClearOnInput = True
     End Sub
 
@@ -524,9 +524,9 @@ Partial Public Class MainForm
                 _memory2 = Val(DisplayLabel.Text)
                 Mem2Display.Text = CStr(_memory2)
             Case eventSender Is Memory1RecallButton
-                DisplayLabel.Text = CStr(_memory1)
+                DisplayLabel.Text = _memory1.ToString(CultureInfo.InvariantCulture)
             Case eventSender Is Memory2RecallButton
-                DisplayLabel.Text = CStr(_memory2)
+                DisplayLabel.Text = _memory2.ToString(CultureInfo.InvariantCulture)
         End Select
     End Sub
 

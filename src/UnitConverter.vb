@@ -698,11 +698,13 @@ Module UnitConverter
 			' 735.49875 = 75 × 9.80665.
 			baseValue = originalValue * 735.49875
 		End If
-		If inputUnit = "pound/inch³" Then
-			baseValue = originalValue * 27679.9
+		If inputUnit = "BTU per hour" Then
+			' 0.29307111 ≈ 1055.056 / 3600, one BTU an hour.
+			baseValue = originalValue * 0.29307111
 		End If
-		If inputUnit = "ton/yard³" Then
-			baseValue = originalValue * 693.5925
+		If inputUnit = "foot-pound per second" Then
+			' One foot-pound is 1.35581795 J, the lbf·ft factor of the torque units.
+			baseValue = originalValue * 1.35581795
 		End If
 	End Sub
 	
@@ -724,11 +726,11 @@ Module UnitConverter
 		If outputUnit = "metric horsepower (PS)" Then
 			convertedValue = baseValue / 735.49875
 		End If
-		If outputUnit = "pound/inch³" Then
-			convertedValue = baseValue / 27679.9
+		If outputUnit = "BTU per hour" Then
+			convertedValue = baseValue / 0.29307111
 		End If
-		If outputUnit = "ton/yard³" Then
-			convertedValue = baseValue / 693.5925
+		If outputUnit = "foot-pound per second" Then
+			convertedValue = baseValue / 1.35581795
 		End If
 	End Sub
 	

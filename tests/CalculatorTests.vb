@@ -62,6 +62,9 @@ Public Class CalculatorTests
                            Assert.Equal({"7 * 6 = 42", "2 ^ 10 = 1024", "9 / 4 = 2.25", "8 - 3 = 5", "5 + 1 = 6"}, c.HistoryBox.Lines.Where(Function(line) line <> "").ToArray())
                            Ui.Press(c.AllClearButton, c.PreviousAnswerButton)
                            Assert.Equal("6", c.DisplayLabel.Text)
+                           ' An operator key after a result works on that result, as its button does.
+                           Ui.Type(c, "*2=*2=")
+                           Assert.Equal("24", c.DisplayLabel.Text)
                        End Sub)
     End Sub
 
@@ -105,6 +108,17 @@ Public Class CalculatorTests
                            ' A function's result is finished: the next digit starts a new entry.
                            Ui.Type(c, "5")
                            Assert.Equal("5", c.DisplayLabel.Text)
+                           ' Where the decimal separator is a comma, a result is still written as
+                           ' the display reads it back.
+                           Dim userCulture As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
+                           System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("de-DE")
+                           Try
+                               Apply(c, "2", c.ReciprocalButton)
+                               Ui.Press(c.AddButton, c.Digit1Button, c.EqualsButton)
+                               Assert.Equal("1.5", c.DisplayLabel.Text)
+                           Finally
+                               System.Threading.Thread.CurrentThread.CurrentCulture = userCulture
+                           End Try
                        End Sub)
     End Sub
 

@@ -19,6 +19,8 @@ Public Class SolverTests
                      Assert.Equal("212", converter.ResultLabel.Text)
                      Convert(converter, "Length", "mile", "kilometre", "1")
                      Assert.Equal("1.609344", converter.ResultLabel.Text)
+                     Convert(converter, "Power", "BTU per hour", "watt", "3600")
+                     Assert.Equal(1055.056, CDbl(converter.ResultLabel.Text), 3)
                  End Sub)
     End Sub
 
