@@ -16,7 +16,7 @@ Module CalculatorEngine
     ''' AC: empties the display and forgets the pending operation.
     ''' </summary>
     Sub ClearAll()
-        Startup.OptionsDialogInstance.DisplayLabel.Text = ""
+        Startup.CalculatorInstance.DisplayLabel.Text = ""
         pendingOperator = ""
         ClearOnInput = False
         ResultShown = False
@@ -28,7 +28,7 @@ Module CalculatorEngine
     ''' </summary>
     Sub SetOperator(ByVal operatorSymbol As String)
         If pendingOperator <> "" Then Evaluate()
-        pendingValue = Val(Startup.OptionsDialogInstance.DisplayLabel.Text)
+        pendingValue = Val(Startup.CalculatorInstance.DisplayLabel.Text)
         pendingOperator = operatorSymbol
         ' The next digit starts the second number.
         ClearOnInput = True
@@ -40,7 +40,7 @@ Module CalculatorEngine
     ''' </summary>
     Sub Evaluate()
         If pendingOperator = "" Then Exit Sub
-        Dim calculator As MainForm = Startup.OptionsDialogInstance
+        Dim calculator As MainForm = Startup.CalculatorInstance
         Dim operand As Double = Val(calculator.DisplayLabel.Text)
         Dim result As Double
         Select Case pendingOperator
@@ -60,14 +60,14 @@ Module CalculatorEngine
     ''' 10x: ten to the power of the display.
     ''' </summary>
     Sub RunCommand()
-        ShowResult(10 ^ Val(Startup.OptionsDialogInstance.DisplayLabel.Text))
+        ShowResult(10 ^ Val(Startup.CalculatorInstance.DisplayLabel.Text))
     End Sub
 
     ''' <summary>
     ''' Shows a finished value, as OnReciprocalClick does, so the next digit starts a new entry.
     ''' </summary>
     Sub ShowResult(ByVal value As Double)
-        Startup.OptionsDialogInstance.DisplayLabel.Text = value.ToString(CultureInfo.InvariantCulture)
+        Startup.CalculatorInstance.DisplayLabel.Text = value.ToString(CultureInfo.InvariantCulture)
         ClearOnInput = True
         ResultShown = True
     End Sub

@@ -554,7 +554,7 @@ Partial Public Class MainForm
     ''' the chosen window's flag on, LoopAgain, then Hide.
     ''' </summary>
     Private Sub OnOpenWindowClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFileMenu.Click, MenuApplicationConversions.Click, MenuApplicationLinear.Click, MenuApplicationQuadratic.Click
-        Startup.ShowOptionsDialog = False
+        Startup.ShowCalculator = False
         Startup.ShowMainDialog = sender Is MenuFileMenu
         Startup.ShowConfigDialog = sender Is MenuApplicationConversions
         Startup.ShowHelpDialog = sender Is MenuApplicationLinear
@@ -570,10 +570,10 @@ Partial Public Class MainForm
     Private Sub OnHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelpAbout.Click, HelpVersionMenuItem.Click, HelpContentsMenuItem.Click, HelpIndexMenuItem.Click
         Select Case True
             Case sender Is MenuHelpAbout
-                Startup.SplashScreen.ShowDialog(Me)
+                Startup.AboutBoxInstance.ShowDialog(Me)
                 ' The About box closes by hiding, and Mono then leaves its owner disabled.
                 Me.Enabled = True
-            Case sender Is HelpVersionMenuItem : Startup.ErrorDialogInstance.ShowDialog(Me)
+            Case sender Is HelpVersionMenuItem : Startup.VersionFormInstance.ShowDialog(Me)
             Case sender Is HelpContentsMenuItem : Help.ShowHelp(Me, HelpProvider.HelpNamespace)
             Case sender Is HelpIndexMenuItem : Help.ShowHelpIndex(Me, HelpProvider.HelpNamespace)
         End Select

@@ -13,7 +13,7 @@ Friend Class MenuForm
 
 	Private Sub SelectCalculator(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 
-		Startup.ShowOptionsDialog = True
+		Startup.ShowCalculator = True
 		Startup.LoopAgain = True
 		Startup.ShowConfigDialog = False
 		Startup.ShowMainDialog = False

@@ -1,12 +1,12 @@
 Friend Module Startup
-    Public Started, ShowOptionsDialog, ShowConfigDialog, ShowLoginDialog, ShowMainDialog, ShowHelpDialog, LoopAgain As Boolean
+    Public Started, ShowCalculator, ShowConfigDialog, ShowLoginDialog, ShowMainDialog, ShowHelpDialog, LoopAgain As Boolean
     ''' <summary>
     ''' Created once and shown again on every pass.
     ''' </summary>
     Public LoginDialogInstance As New LoginDialog
-    Public OptionsDialogInstance As New MainForm
-    Public SplashScreen As New AboutBox
-    Public ErrorDialogInstance As New VersionForm
+    Public CalculatorInstance As New MainForm
+    Public AboutBoxInstance As New AboutBox
+    Public VersionFormInstance As New VersionForm
     Public MainDialogInstance As New MenuForm
     Public ConfigDialogInstance As New ConfigDialog
     Public HelpDialogInstance As New HelpDialog
@@ -16,7 +16,7 @@ Friend Module Startup
     <STAThread()> Sub Main()
         ShowMainDialog = True
         ShowConfigDialog = False
-        ShowOptionsDialog = False
+        ShowCalculator = False
         ShowLoginDialog = False
         LoopAgain = False
         Started = True
@@ -27,7 +27,7 @@ Friend Module Startup
             ' window shown last sets LoopAgain again before closing.
             LoopAgain = False
             If ShowMainDialog = True Then MainDialogInstance.ShowDialog()
-            If ShowOptionsDialog = True Then LoopAgain = False : OptionsDialogInstance.ShowDialog()
+            If ShowCalculator = True Then LoopAgain = False : CalculatorInstance.ShowDialog()
             If ShowConfigDialog = True Then LoopAgain = False : ConfigDialogInstance.ShowDialog()
             If ShowLoginDialog = True Then LoopAgain = False : LoginDialogInstance.ShowDialog()
             If ShowHelpDialog = True Then LoopAgain = False : HelpDialogInstance.ShowDialog()

@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' </summary>
 Public Class CalculatorTests
     Private Shared Sub WithCalculator(ByVal test As Action(Of MainForm))
-        Ui.Shown(Startup.OptionsDialogInstance,
+        Ui.Shown(Startup.CalculatorInstance,
                  Sub(calculator)
                      calculator.AllClearButton.PerformClick()
                      calculator.MenuOption2.PerformClick()
@@ -224,8 +224,8 @@ Public Class CalculatorTests
     <Fact>
     Public Sub FileMenuAndApplicationItemsSetTheFlagsOfTheWindowTheyOpen()
         Ui.Run(Sub()
-                   Dim c As MainForm = Startup.OptionsDialogInstance
-                   Dim flags As Func(Of Boolean()) = Function() {Startup.ShowMainDialog, Startup.ShowOptionsDialog, Startup.ShowConfigDialog, Startup.ShowHelpDialog, Startup.ShowLoginDialog, Startup.LoopAgain}
+                   Dim c As MainForm = Startup.CalculatorInstance
+                   Dim flags As Func(Of Boolean()) = Function() {Startup.ShowMainDialog, Startup.ShowCalculator, Startup.ShowConfigDialog, Startup.ShowHelpDialog, Startup.ShowLoginDialog, Startup.LoopAgain}
                    c.MenuFileMenu.PerformClick()
                    Assert.Equal({True, False, False, False, False, True}, flags())
                    c.MenuApplicationConversions.PerformClick()
@@ -240,7 +240,7 @@ Public Class CalculatorTests
     <Fact>
     Public Sub HelpAboutShowsTheAboutBoxWhoseLabelsSwitchViewsAndWhoseLinkIsFollowed()
         WithCalculator(Sub(c)
-                           Dim about As AboutBox = Startup.SplashScreen
+                           Dim about As AboutBox = Startup.AboutBoxInstance
                            Dim seen As Boolean
                            Ui.When(Function() about.Visible,
                                    Sub()
@@ -262,7 +262,7 @@ Public Class CalculatorTests
     <Fact>
     Public Sub HelpVersionShowsTheVersionWindowWhichCloses()
         WithCalculator(Sub(c)
-                           Dim version As VersionForm = Startup.ErrorDialogInstance
+                           Dim version As VersionForm = Startup.VersionFormInstance
                            Dim seen As Boolean
                            Ui.When(Function() version.Visible,
                                    Sub()

@@ -48,8 +48,8 @@ Public Class StartupTests
                    Select Case choice
                        Case "Calculator"
                            button = menu.CalcButton
-                           target = Startup.OptionsDialogInstance
-                           back = Sub() Startup.OptionsDialogInstance.MenuFileMenu.PerformClick()
+                           target = Startup.CalculatorInstance
+                           back = Sub() Startup.CalculatorInstance.MenuFileMenu.PerformClick()
                        Case "Conversion"
                            button = menu.ConvertButton
                            target = Startup.ConfigDialogInstance
@@ -85,7 +85,7 @@ Public Class StartupTests
     <Fact>
     Public Sub CalculatorFileExitEndsTheProgram()
         Ui.Run(Sub()
-                   Dim calculator As MainForm = Startup.OptionsDialogInstance
+                   Dim calculator As MainForm = Startup.CalculatorInstance
                    Ui.When(Function() Startup.MainDialogInstance.Visible,
                            Sub()
                                Startup.MainDialogInstance.CalcButton.PerformClick()

@@ -73,7 +73,7 @@ Module Ui
                                   Catch ex As Exception
                                       If _failure Is Nothing Then _failure = ex
                                       Startup.LoopAgain = False
-                                      Startup.ShowOptionsDialog = False
+                                      Startup.ShowCalculator = False
                                       Startup.ShowConfigDialog = False
                                       Startup.ShowHelpDialog = False
                                       Startup.ShowLoginDialog = False
