@@ -59,7 +59,7 @@ Module CalculatorEngine
     ''' <summary>
     ''' 10x: ten to the power of the display.
     ''' </summary>
-    Sub RunCommand()
+    Sub PowerOfTen()
         ShowResult(10 ^ Val(Startup.CalculatorInstance.DisplayLabel.Text))
     End Sub
 

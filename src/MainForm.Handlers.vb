@@ -75,11 +75,11 @@ Partial Public Class MainForm
         CalculatorEngine.ClearOnInput = True
     End Sub
 
-    Private Sub OnMemoryRecallClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AllClearButton.Click
+    Private Sub OnAllClearClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AllClearButton.Click
         CalculatorEngine.ClearAll()
     End Sub
 
-    Private Sub OnMemoryShowClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PreviousAnswerButton.Click
+    Private Sub OnPreviousAnswerClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PreviousAnswerButton.Click
         ' The last answer replaces the display, but ClearOnInput is not changed, so later digits
         ' are appended to it.
         DisplayLabel.Text = CalculatorEngine.LastAnswer.ToString(CultureInfo.InvariantCulture)
@@ -100,7 +100,7 @@ Partial Public Class MainForm
         DisplayLabel.Text = ""
     End Sub
 
-    Private Sub OnToggleThemeClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles InverseButton.Click
+    Private Sub OnInverseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles InverseButton.Click
 
         ' The colour and the image must change together with InverseActive, or the button would
         ' show the wrong state.
@@ -179,7 +179,7 @@ Partial Public Class MainForm
         CalculatorEngine.ResultShown = True
     End Sub
 
-    Private Sub OnKeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub MainForm_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' This runs for every key but the operator, e, = and Enter keys, which work on the result as
         ' their buttons do, so any other key after a result, Backspace too, first empties the display.
         If CalculatorEngine.ClearOnInput = True And InStr("+-*/^e=" & vbCr, eventArgs.KeyChar) = 0 Then
@@ -239,8 +239,8 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub OnCalculatorCommandClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerTenButton.Click
-        CalculatorEngine.RunCommand()
+    Private Sub OnPowerTenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerTenButton.Click
+        CalculatorEngine.PowerOfTen()
     End Sub
 
     Private Sub ShowBasicLayout()
@@ -338,7 +338,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub OnBasicModeSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FunctionMiniModeMenuItem.Click
+    Private Sub OnMiniModeSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FunctionMiniModeMenuItem.Click
         ' Only one mode menu item is ever checked.
         FunctionMiniModeMenuItem.Checked = True
         ScientificModeMenuItem.Checked = False
@@ -361,7 +361,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub OnToggleBannerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
+    Private Sub OnBannerTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
 
         Dim [assembly] As System.Reflection.Assembly = Me.GetType().Assembly
         Dim rm As System.Resources.ResourceManager
@@ -428,7 +428,7 @@ Partial Public Class MainForm
     End Function
 
     Private Sub OnDigitClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Digit0Button.Click, Digit1Button.Click, Digit2Button.Click, Digit3Button.Click, Digit4Button.Click, Digit5Button.Click, Digit6Button.Click, Digit7Button.Click, Digit8Button.Click, Digit9Button.Click
-        ' As OnKeyPress: the first digit after a finished result starts a new entry.
+        ' As MainForm_KeyPress: the first digit after a finished result starts a new entry.
         If CalculatorEngine.ClearOnInput = True Then
             DisplayLabel.Text = ""
             CalculatorEngine.ClearOnInput = False
