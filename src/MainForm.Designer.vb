@@ -27,9 +27,9 @@ Partial Public Class MainForm
         Me.PowerTenButton = New System.Windows.Forms.Button
         Me.PowerButton = New System.Windows.Forms.Button
         Me.InverseButton = New System.Windows.Forms.Button
-        Me.ScientificButton3 = New System.Windows.Forms.Button
-        Me.ScientificButton2 = New System.Windows.Forms.Button
-        Me.ScientificButton1 = New System.Windows.Forms.Button
+        Me.TanhButton = New System.Windows.Forms.Button
+        Me.CoshButton = New System.Windows.Forms.Button
+        Me.SinhButton = New System.Windows.Forms.Button
         Me.ReciprocalButton = New System.Windows.Forms.Button
         Me.BackspaceButton = New System.Windows.Forms.Button
         Me.PreviousAnswerButton = New System.Windows.Forms.Button
@@ -314,38 +314,38 @@ Partial Public Class MainForm
         Me.InverseButton.Size = New System.Drawing.Size(88, 32)
         Me.InverseButton.TabIndex = 28
         'TanhBtn
-        Me.ScientificButton3.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.ScientificButton3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ScientificButton3.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScientificButton3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ScientificButton3.Location = New System.Drawing.Point(408, 240)
-        Me.ScientificButton3.Name = "TanhBtn"
-        Me.ScientificButton3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ScientificButton3.Size = New System.Drawing.Size(40, 33)
-        Me.ScientificButton3.TabIndex = 34
-        Me.ScientificButton3.Text = "tanh"
+        Me.TanhButton.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.TanhButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.TanhButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TanhButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.TanhButton.Location = New System.Drawing.Point(408, 240)
+        Me.TanhButton.Name = "TanhBtn"
+        Me.TanhButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TanhButton.Size = New System.Drawing.Size(40, 33)
+        Me.TanhButton.TabIndex = 34
+        Me.TanhButton.Text = "tanh"
         'CoshBtn
-        Me.ScientificButton2.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.ScientificButton2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ScientificButton2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScientificButton2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ScientificButton2.Location = New System.Drawing.Point(408, 200)
-        Me.ScientificButton2.Name = "CoshBtn"
-        Me.ScientificButton2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ScientificButton2.Size = New System.Drawing.Size(40, 33)
-        Me.ScientificButton2.TabIndex = 32
-        Me.ScientificButton2.Text = "cosh"
+        Me.CoshButton.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.CoshButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.CoshButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CoshButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.CoshButton.Location = New System.Drawing.Point(408, 200)
+        Me.CoshButton.Name = "CoshBtn"
+        Me.CoshButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.CoshButton.Size = New System.Drawing.Size(40, 33)
+        Me.CoshButton.TabIndex = 32
+        Me.CoshButton.Text = "cosh"
         'SinhBtn
-        Me.ScientificButton1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.ScientificButton1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ScientificButton1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScientificButton1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ScientificButton1.Location = New System.Drawing.Point(408, 160)
-        Me.ScientificButton1.Name = "SinhBtn"
-        Me.ScientificButton1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ScientificButton1.Size = New System.Drawing.Size(40, 33)
-        Me.ScientificButton1.TabIndex = 30
-        Me.ScientificButton1.Text = "sinh"
+        Me.SinhButton.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.SinhButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.SinhButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SinhButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.SinhButton.Location = New System.Drawing.Point(408, 160)
+        Me.SinhButton.Name = "SinhBtn"
+        Me.SinhButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SinhButton.Size = New System.Drawing.Size(40, 33)
+        Me.SinhButton.TabIndex = 30
+        Me.SinhButton.Text = "sinh"
         'ReciprocalButton
         Me.ReciprocalButton.BackColor = System.Drawing.Color.LightSteelBlue
         Me.ReciprocalButton.Cursor = System.Windows.Forms.Cursors.Default
@@ -909,9 +909,9 @@ Partial Public Class MainForm
         Me.ScientificPanel.Controls.Add(Me.BoltzmannButton)
         Me.Controls.Add(Me.PowerButton)
         Me.ScientificPanel.Controls.Add(Me.InverseButton)
-        Me.ScientificPanel.Controls.Add(Me.ScientificButton3)
-        Me.ScientificPanel.Controls.Add(Me.ScientificButton2)
-        Me.ScientificPanel.Controls.Add(Me.ScientificButton1)
+        Me.ScientificPanel.Controls.Add(Me.TanhButton)
+        Me.ScientificPanel.Controls.Add(Me.CoshButton)
+        Me.ScientificPanel.Controls.Add(Me.SinhButton)
         Me.Controls.Add(Me.ReciprocalButton)
         Me.Controls.Add(Me.BackspaceButton)
         Me.Controls.Add(Me.PreviousAnswerButton)

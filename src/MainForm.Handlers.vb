@@ -39,9 +39,9 @@ Partial Public Class MainForm
         SinButton.Image = FilterButtonImage(SinButton.Image, SinButton)
         CosButton.Image = FilterButtonImage(CosButton.Image, CosButton)
         TanButton.Image = FilterButtonImage(TanButton.Image, TanButton)
-        ScientificButton2.Image = FilterButtonImage(ScientificButton2.Image, ScientificButton2)
-        ScientificButton3.Image = FilterButtonImage(ScientificButton3.Image, ScientificButton3)
-        ScientificButton1.Image = FilterButtonImage(ScientificButton1.Image, ScientificButton1)
+        CoshButton.Image = FilterButtonImage(CoshButton.Image, CoshButton)
+        TanhButton.Image = FilterButtonImage(TanhButton.Image, TanhButton)
+        SinhButton.Image = FilterButtonImage(SinhButton.Image, SinhButton)
         ' Both Inverse images are filtered once here, so the toggle can swap them later without
         ' filtering on each click.
         _bitmapOn = FilterButtonImage(_bitmapOn, InverseButton)
@@ -465,7 +465,7 @@ Partial Public Class MainForm
         CalculatorEngine.ShowResult(Math.Exp(Val(DisplayLabel.Text)))
     End Sub
 
-    Private Sub OnFunctionClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SinButton.Click, CosButton.Click, TanButton.Click, ScientificButton1.Click, ScientificButton2.Click, ScientificButton3.Click, SquaredButton.Click, CubedButton.Click, SquareRootButton.Click, CubeRootButton.Click, NaturalLogButton.Click
+    Private Sub OnFunctionClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SinButton.Click, CosButton.Click, TanButton.Click, SinhButton.Click, CoshButton.Click, TanhButton.Click, SquaredButton.Click, CubedButton.Click, SquareRootButton.Click, CubeRootButton.Click, NaturalLogButton.Click
         Dim x As Double = Val(DisplayLabel.Text)
         ' The trig buttons take and give degrees while Options > Degrees (MenuOption1) is checked.
         Dim radiansPerUnit As Double = 1
@@ -476,9 +476,9 @@ Partial Public Class MainForm
             Case eventSender Is SinButton : result = If(inverse, Math.Asin(x) / radiansPerUnit, Math.Sin(x * radiansPerUnit))
             Case eventSender Is CosButton : result = If(inverse, Math.Acos(x) / radiansPerUnit, Math.Cos(x * radiansPerUnit))
             Case eventSender Is TanButton : result = If(inverse, Math.Atan(x) / radiansPerUnit, Math.Tan(x * radiansPerUnit))
-            Case eventSender Is ScientificButton1 : result = Math.Sinh(x)
-            Case eventSender Is ScientificButton2 : result = Math.Cosh(x)
-            Case eventSender Is ScientificButton3 : result = Math.Tanh(x)
+            Case eventSender Is SinhButton : result = Math.Sinh(x)
+            Case eventSender Is CoshButton : result = Math.Cosh(x)
+            Case eventSender Is TanhButton : result = Math.Tanh(x)
             Case eventSender Is SquaredButton : result = x ^ 2
             Case eventSender Is CubedButton : result = x ^ 3
             Case eventSender Is SquareRootButton : result = Math.Sqrt(x)

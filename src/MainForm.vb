@@ -83,9 +83,9 @@ Partial Public Class MainForm
     Public WithEvents AddButton As System.Windows.Forms.Button
     Public WithEvents CosButton As System.Windows.Forms.Button
     Public WithEvents TanButton As System.Windows.Forms.Button
-    Public WithEvents ScientificButton1 As System.Windows.Forms.Button
-    Public WithEvents ScientificButton2 As System.Windows.Forms.Button
-    Public WithEvents ScientificButton3 As System.Windows.Forms.Button
+    Public WithEvents SinhButton As System.Windows.Forms.Button
+    Public WithEvents CoshButton As System.Windows.Forms.Button
+    Public WithEvents TanhButton As System.Windows.Forms.Button
     Friend WithEvents ScientificPanel As System.Windows.Forms.Panel
     Friend WithEvents CalcMainMenu As System.Windows.Forms.MainMenu
     Friend WithEvents MenuFile As System.Windows.Forms.MenuItem
