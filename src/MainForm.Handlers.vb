@@ -89,9 +89,7 @@ Partial Public Class MainForm
 
         ' An empty display is skipped, since Remove at index -1 would throw.
         If DisplayLabel.Text.Length > 0 Then
-            Dim ts2 As String
-            ts2 = DisplayLabel.Text.Remove(DisplayLabel.Text.Length - 1, 1)
-            DisplayLabel.Text = ts2
+            DisplayLabel.Text = DisplayLabel.Text.Remove(DisplayLabel.Text.Length - 1, 1)
         End If
 
     End Sub
