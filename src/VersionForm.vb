@@ -7,11 +7,11 @@ Public Class VersionForm
         Dim MyAssembly As System.Reflection.Assembly = Me.GetType().Assembly
         ' The base name must match the embedded resources file, or GetObject throws
         ' MissingManifestResourceException.
-        Dim AboutForm As New System.Resources.ResourceManager("Calculator_Project_V2.CalcResources", MyAssembly)
+        Dim resources As New System.Resources.ResourceManager("Calculator_Project_V2.CalcResources", MyAssembly)
         ' Option Strict Off permits this implicit cast; a missing key yields Nothing.
-        Dim image1 As System.Drawing.Image = AboutForm.GetObject("Background Pic")
+        Dim image1 As System.Drawing.Image = resources.GetObject("Background Pic")
         Me.BackgroundImage = image1
-        Dim image2 As System.Drawing.Image = AboutForm.GetObject("Large LSB Icon")
+        Dim image2 As System.Drawing.Image = resources.GetObject("Large LSB Icon")
         CloseButton.BackgroundImage = image2
     End Sub
 
